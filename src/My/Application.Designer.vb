@@ -4,7 +4,8 @@ Option Explicit On
 
 Namespace My
 
-    'The compiler supplies Main for MyType WindowsForms; this part names the main form.
+    'The compiler supplies Main for MyType WindowsForms; this part names the main form:
+    'Form2 when the program is started with the argument Form2, else FrmXML.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -18,7 +19,11 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.LendoArquivosXML.FrmXML
+            If Me.CommandLineArgs.Contains("Form2") Then
+                Me.MainForm = Global.LendoArquivosXML.Form2
+            Else
+                Me.MainForm = Global.LendoArquivosXML.FrmXML
+            End If
         End Sub
     End Class
 End Namespace
