@@ -9,19 +9,21 @@ Public Class FrmXML
         objReader.XmlResolver = Nothing
         Dim lista As New ArrayList
         Dim sDado As String
-        While objReader.Read()
-            Select Case objReader.NodeType
-                Case Xml.XmlNodeType.Element
-                    If objReader.HasAttributes Then
-                        ' Attribute values are listed before the element's own text.
-                        While (objReader.MoveToNextAttribute())
-                            lista.Add(objReader.Value)
-                        End While
-                    End If
-                Case Xml.XmlNodeType.Text
-                    lista.Add(objReader.Value)
-            End Select
-        End While
+        Using objReader
+            While objReader.Read()
+                Select Case objReader.NodeType
+                    Case Xml.XmlNodeType.Element
+                        If objReader.HasAttributes Then
+                            ' Attribute values are listed before the element's own text.
+                            While (objReader.MoveToNextAttribute())
+                                lista.Add(objReader.Value)
+                            End While
+                        End If
+                    Case Xml.XmlNodeType.Text
+                        lista.Add(objReader.Value)
+                End Select
+            End While
+        End Using
         ' The list box is never cleared, so each click appends again.
         For Each sDado In lista
             ListBox1.Items.Add(sDado)
